@@ -1,0 +1,2 @@
+Module MSWord
+End Module

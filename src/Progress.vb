@@ -1,0 +1,31 @@
+Public Class Progress
+
+    Private Property font_pyt As Integer
+
+    Private Sub Progress_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If (Timer1.Enabled = True) Then Timer1.Stop()
+
+    End Sub
+
+    Private Sub Progress_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Integer storage rounds the result: a height of 500 gives 8.4855, stored as 8, so the
+        ' font is 11 points.
+        font_pyt = (0.0161 * Form1.TableLayoutPanel2.Height) + 0.4355
+        Me.Font = New Font(Me.Font.FontFamily, font_pyt + 3)
+
+        Label1.Text = "Proszę czekać. Trwa kopiowanie aktów i pytań ..."
+        ProgressBar1.Value = 0
+        Timer1.Start()
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ProgressBar1.Maximum = 18
+        ProgressBar1.Value = ProgressBar1.Value + 1
+        ' Ticks come one second apart, so the bar fills in 18 seconds; stopping here keeps Value
+        ' within Maximum.
+        If ProgressBar1.Value >= ProgressBar1.Maximum Then
+            Timer1.Stop()
+            Label1.Text = "Proszę czekać. Zapisywanie ustawień ..."
+        End If
+    End Sub
+End Class

@@ -1,0 +1,432 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class wykresy_exam
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim ChartArea1 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
+        Dim Legend1 As System.Windows.Forms.DataVisualization.Charting.Legend = New System.Windows.Forms.DataVisualization.Charting.Legend()
+        Dim Legend2 As System.Windows.Forms.DataVisualization.Charting.Legend = New System.Windows.Forms.DataVisualization.Charting.Legend()
+        Dim LegendItem1 As System.Windows.Forms.DataVisualization.Charting.LegendItem = New System.Windows.Forms.DataVisualization.Charting.LegendItem()
+        Dim Series1 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim Series2 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Me.RESETUJ = New System.Windows.Forms.DataGridViewButtonColumn()
+        Me.NR = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.KOLORYToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PokażToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UkryjToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WYBIERZ = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.USTAWA = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.Chart1 = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.MenuStrip1.SuspendLayout()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage2.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        CType(Me.Chart1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabControl1.SuspendLayout()
+        Me.TableLayoutPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'RESETUJ
+        '
+        Me.RESETUJ.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.ColumnHeader
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle1.BackColor = System.Drawing.Color.White
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        DataGridViewCellStyle1.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle1.Padding = New System.Windows.Forms.Padding(10)
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.Color.Sienna
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.Color.White
+        Me.RESETUJ.DefaultCellStyle = DataGridViewCellStyle1
+        Me.RESETUJ.FillWeight = 5.0!
+        Me.RESETUJ.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.RESETUJ.HeaderText = "RESETUJ"
+        Me.RESETUJ.MinimumWidth = 70
+        Me.RESETUJ.Name = "RESETUJ"
+        Me.RESETUJ.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.RESETUJ.Text = "X"
+        Me.RESETUJ.UseColumnTextForButtonValue = True
+        Me.RESETUJ.Width = 98
+        '
+        'NR
+        '
+        Me.NR.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.ColumnHeader
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.NR.DefaultCellStyle = DataGridViewCellStyle2
+        Me.NR.HeaderText = "NR"
+        Me.NR.MinimumWidth = 60
+        Me.NR.Name = "NR"
+        Me.NR.ReadOnly = True
+        Me.NR.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.NR.Width = 60
+        '
+        'Button3
+        '
+        Me.Button3.AutoSize = True
+        Me.Button3.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.Button3.FlatAppearance.BorderColor = System.Drawing.Color.Linen
+        Me.Button3.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Transparent
+        Me.Button3.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Transparent
+        Me.Button3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Button3.ForeColor = System.Drawing.Color.Linen
+        Me.Button3.Location = New System.Drawing.Point(246, 10)
+        Me.Button3.Margin = New System.Windows.Forms.Padding(0, 5, 45, 5)
+        Me.Button3.MinimumSize = New System.Drawing.Size(105, 0)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Padding = New System.Windows.Forms.Padding(2)
+        Me.Button3.Size = New System.Drawing.Size(105, 41)
+        Me.Button3.TabIndex = 13
+        Me.Button3.Text = "0"
+        Me.Button3.UseVisualStyleBackColor = True
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.BackColor = System.Drawing.Color.Transparent
+        Me.MenuStrip1.Dock = System.Windows.Forms.DockStyle.None
+        Me.MenuStrip1.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.MenuStrip1.ImageScalingSize = New System.Drawing.Size(24, 24)
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KOLORYToolStripMenuItem})
+        Me.MenuStrip1.Location = New System.Drawing.Point(567, 10)
+        Me.MenuStrip1.Margin = New System.Windows.Forms.Padding(0, 5, 0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Padding = New System.Windows.Forms.Padding(9, 0, 0, 0)
+        Me.MenuStrip1.Size = New System.Drawing.Size(249, 39)
+        Me.MenuStrip1.TabIndex = 10
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'KOLORYToolStripMenuItem
+        '
+        Me.KOLORYToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.KOLORYToolStripMenuItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.KOLORYToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PokażToolStripMenuItem, Me.UkryjToolStripMenuItem})
+        Me.KOLORYToolStripMenuItem.ForeColor = System.Drawing.Color.FromArgb(CType(CType(33, Byte), Integer), CType(CType(33, Byte), Integer), CType(CType(33, Byte), Integer))
+        Me.KOLORYToolStripMenuItem.Name = "KOLORYToolStripMenuItem"
+        Me.KOLORYToolStripMenuItem.Padding = New System.Windows.Forms.Padding(5)
+        Me.KOLORYToolStripMenuItem.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.KOLORYToolStripMenuItem.Size = New System.Drawing.Size(100, 39)
+        Me.KOLORYToolStripMenuItem.Text = "ETYKIETY"
+        Me.KOLORYToolStripMenuItem.TextDirection = System.Windows.Forms.ToolStripTextDirection.Horizontal
+        '
+        'PokażToolStripMenuItem
+        '
+        Me.PokażToolStripMenuItem.Name = "PokażToolStripMenuItem"
+        Me.PokażToolStripMenuItem.Size = New System.Drawing.Size(210, 30)
+        Me.PokażToolStripMenuItem.Text = "Pokaż"
+        '
+        'UkryjToolStripMenuItem
+        '
+        Me.UkryjToolStripMenuItem.Checked = True
+        Me.UkryjToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.UkryjToolStripMenuItem.Name = "UkryjToolStripMenuItem"
+        Me.UkryjToolStripMenuItem.Size = New System.Drawing.Size(210, 30)
+        Me.UkryjToolStripMenuItem.Text = "Ukryj"
+        '
+        'WYBIERZ
+        '
+        Me.WYBIERZ.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.ColumnHeader
+        Me.WYBIERZ.FalseValue = "0"
+        Me.WYBIERZ.HeaderText = "WYBIERZ"
+        Me.WYBIERZ.Name = "WYBIERZ"
+        Me.WYBIERZ.TrueValue = "1"
+        Me.WYBIERZ.Width = 103
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.AllowUserToDeleteRows = False
+        Me.DataGridView1.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.DisplayedCells
+        DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle3.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        DataGridViewCellStyle3.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle3.Padding = New System.Windows.Forms.Padding(3)
+        DataGridViewCellStyle3.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.DataGridView1.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle3
+        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.WYBIERZ, Me.NR, Me.USTAWA, Me.RESETUJ})
+        Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DataGridView1.Location = New System.Drawing.Point(0, 0)
+        Me.DataGridView1.Margin = New System.Windows.Forms.Padding(0)
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.RowHeadersVisible = False
+        Me.DataGridView1.RowTemplate.DefaultCellStyle.Padding = New System.Windows.Forms.Padding(5)
+        Me.DataGridView1.RowTemplate.DefaultCellStyle.SelectionBackColor = System.Drawing.Color.Sienna
+        Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView1.Size = New System.Drawing.Size(1008, 711)
+        Me.DataGridView1.TabIndex = 14
+        '
+        'USTAWA
+        '
+        Me.USTAWA.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle4.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.USTAWA.DefaultCellStyle = DataGridViewCellStyle4
+        Me.USTAWA.HeaderText = "USTAWA"
+        Me.USTAWA.Name = "USTAWA"
+        Me.USTAWA.ReadOnly = True
+        Me.USTAWA.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'TabPage2
+        '
+        Me.TabPage2.Controls.Add(Me.DataGridView1)
+        Me.TabPage2.Location = New System.Drawing.Point(4, 5)
+        Me.TabPage2.Margin = New System.Windows.Forms.Padding(0)
+        Me.TabPage2.Name = "TabPage2"
+        Me.TabPage2.Size = New System.Drawing.Size(1008, 711)
+        Me.TabPage2.TabIndex = 1
+        '
+        'Button5
+        '
+        Me.Button5.AutoSize = True
+        Me.Button5.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.Button5.BackColor = System.Drawing.Color.Transparent
+        Me.Button5.FlatAppearance.BorderSize = 0
+        Me.Button5.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Transparent
+        Me.Button5.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Transparent
+        Me.Button5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button5.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Button5.ForeColor = System.Drawing.Color.Linen
+        Me.Button5.Location = New System.Drawing.Point(5, 5)
+        Me.Button5.Margin = New System.Windows.Forms.Padding(0)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Padding = New System.Windows.Forms.Padding(9, 9, 0, 9)
+        Me.Button5.Size = New System.Drawing.Size(241, 53)
+        Me.Button5.TabIndex = 4
+        Me.Button5.Text = "ZAPISANYCH WYNIKÓW :"
+        Me.Button5.UseVisualStyleBackColor = False
+        '
+        'TabPage1
+        '
+        Me.TabPage1.Controls.Add(Me.Chart1)
+        Me.TabPage1.Location = New System.Drawing.Point(4, 5)
+        Me.TabPage1.Margin = New System.Windows.Forms.Padding(0)
+        Me.TabPage1.Name = "TabPage1"
+        Me.TabPage1.Size = New System.Drawing.Size(1008, 711)
+        Me.TabPage1.TabIndex = 0
+        '
+        'Chart1
+        '
+        Me.Chart1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Chart1.BackColor = System.Drawing.Color.WhiteSmoke
+        ChartArea1.Area3DStyle.Enable3D = True
+        ChartArea1.AxisX.Crossing = -1.7976931348623157E+308R
+        ChartArea1.AxisX.Interval = 10.0R
+        ChartArea1.AxisX.IntervalOffset = 10.0R
+        ChartArea1.AxisX.IntervalType = System.Windows.Forms.DataVisualization.Charting.DateTimeIntervalType.Number
+        ChartArea1.AxisX.LabelAutoFitMaxFontSize = 13
+        ChartArea1.AxisX.LabelAutoFitMinFontSize = 8
+        ChartArea1.AxisX.Maximum = 80.0R
+        ChartArea1.AxisX.Minimum = 0.0R
+        ChartArea1.AxisX.TextOrientation = System.Windows.Forms.DataVisualization.Charting.TextOrientation.Horizontal
+        ChartArea1.AxisX.Title = " [ -najstarsze- ]                                                KOLEJNE  EGZAMINY                                             [ -najnowsze- ] "
+        ChartArea1.AxisX.TitleFont = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        ChartArea1.AxisX.TitleForeColor = System.Drawing.Color.Maroon
+        ChartArea1.AxisX2.TitleFont = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        ChartArea1.AxisX2.TitleForeColor = System.Drawing.Color.Maroon
+        ChartArea1.AxisY.Interval = 5.0R
+        ChartArea1.AxisY.LabelAutoFitMaxFontSize = 13
+        ChartArea1.AxisY.LabelAutoFitMinFontSize = 8
+        ChartArea1.AxisY.MajorGrid.Interval = 5.0R
+        ChartArea1.AxisY.Maximum = 100.0R
+        ChartArea1.AxisY.Minimum = 0.0R
+        ChartArea1.AxisY.TextOrientation = System.Windows.Forms.DataVisualization.Charting.TextOrientation.Rotated270
+        ChartArea1.AxisY.Title = "WYNIKI"
+        ChartArea1.AxisY.TitleFont = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        ChartArea1.AxisY.TitleForeColor = System.Drawing.Color.Maroon
+        ChartArea1.Name = "ChartArea1"
+        Me.Chart1.ChartAreas.Add(ChartArea1)
+        Me.Chart1.Cursor = System.Windows.Forms.Cursors.Default
+        Legend1.Alignment = System.Drawing.StringAlignment.Center
+        Legend1.DockedToChartArea = "ChartArea1"
+        Legend1.Docking = System.Windows.Forms.DataVisualization.Charting.Docking.Top
+        Legend1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Legend1.IsTextAutoFit = False
+        Legend1.Name = "Legend1"
+        Legend2.Alignment = System.Drawing.StringAlignment.Far
+        LegendItem1.Color = System.Drawing.Color.DarkGray
+        LegendItem1.Name = "Próg zdawalności = 00"
+        Legend2.CustomItems.Add(LegendItem1)
+        Legend2.DockedToChartArea = "ChartArea1"
+        Legend2.Docking = System.Windows.Forms.DataVisualization.Charting.Docking.Top
+        Legend2.Enabled = False
+        Legend2.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Legend2.IsTextAutoFit = False
+        Legend2.MaximumAutoSize = 60.0!
+        Legend2.Name = "Legend2"
+        Me.Chart1.Legends.Add(Legend1)
+        Me.Chart1.Legends.Add(Legend2)
+        Me.Chart1.Location = New System.Drawing.Point(0, 0)
+        Me.Chart1.Margin = New System.Windows.Forms.Padding(0)
+        Me.Chart1.Name = "Chart1"
+        Series1.ChartArea = "ChartArea1"
+        Series1.Color = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Series1.EmptyPointStyle.LabelForeColor = System.Drawing.Color.Empty
+        Series1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Series1.LabelAngle = -90
+        Series1.LabelBackColor = System.Drawing.Color.White
+        Series1.LabelBorderColor = System.Drawing.Color.Gray
+        Series1.Legend = "Legend1"
+        Series1.LegendText = "Brak zapisanych wyników dla wybranych aktów prawnych"
+        Series1.Name = "Series1"
+        Series1.SmartLabelStyle.Enabled = False
+        Series1.ToolTip = "#VAL{N0}"
+        Series2.ChartArea = "ChartArea1"
+        Series2.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
+        Series2.Color = System.Drawing.Color.DarkGray
+        Series2.IsVisibleInLegend = False
+        Series2.Legend = "Legend1"
+        Series2.Name = "Series2"
+        Series2.YValuesPerPoint = 2
+        Me.Chart1.Series.Add(Series1)
+        Me.Chart1.Series.Add(Series2)
+        Me.Chart1.Size = New System.Drawing.Size(1009, 636)
+        Me.Chart1.TabIndex = 5
+        Me.Chart1.Text = "Chart1"
+        Me.Chart1.TextAntiAliasingQuality = System.Windows.Forms.DataVisualization.Charting.TextAntiAliasingQuality.Normal
+        '
+        'TabControl1
+        '
+        Me.TabControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.TabControl1.Appearance = System.Windows.Forms.TabAppearance.FlatButtons
+        Me.TabControl1.Controls.Add(Me.TabPage1)
+        Me.TabControl1.Controls.Add(Me.TabPage2)
+        Me.TabControl1.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.TabControl1.ItemSize = New System.Drawing.Size(1, 1)
+        Me.TabControl1.Location = New System.Drawing.Point(-6, 62)
+        Me.TabControl1.Margin = New System.Windows.Forms.Padding(0)
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.Padding = New System.Drawing.Point(0, 0)
+        Me.TabControl1.SelectedIndex = 0
+        Me.TabControl1.Size = New System.Drawing.Size(1016, 720)
+        Me.TabControl1.TabIndex = 14
+        '
+        'TableLayoutPanel1
+        '
+        Me.TableLayoutPanel1.AutoSize = True
+        Me.TableLayoutPanel1.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.TableLayoutPanel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(97, Byte), Integer), CType(CType(97, Byte), Integer), CType(CType(97, Byte), Integer))
+        Me.TableLayoutPanel1.ColumnCount = 9
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 97.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 1.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 2.0!))
+        Me.TableLayoutPanel1.Controls.Add(Me.Button3, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.MenuStrip1, 5, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.Button5, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.Button1, 7, 0)
+        Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)
+        Me.TableLayoutPanel1.Margin = New System.Windows.Forms.Padding(0)
+        Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+        Me.TableLayoutPanel1.Padding = New System.Windows.Forms.Padding(5)
+        Me.TableLayoutPanel1.RowCount = 1
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(1002, 63)
+        Me.TableLayoutPanel1.TabIndex = 13
+        '
+        'Button1
+        '
+        Me.Button1.AutoSize = True
+        Me.Button1.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.Button1.BackColor = System.Drawing.Color.FromArgb(CType(CType(245, Byte), Integer), CType(CType(124, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Button1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Button1.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(66, Byte), Integer), CType(CType(66, Byte), Integer), CType(CType(66, Byte), Integer))
+        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Button1.ForeColor = System.Drawing.Color.White
+        Me.Button1.Location = New System.Drawing.Point(822, 10)
+        Me.Button1.Margin = New System.Windows.Forms.Padding(5, 5, 5, 9)
+        Me.Button1.MinimumSize = New System.Drawing.Size(165, 0)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(165, 39)
+        Me.Button1.TabIndex = 14
+        Me.Button1.Text = "RESETUJ"
+        Me.Button1.UseVisualStyleBackColor = False
+        '
+        'wykresy_exam
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 20.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1002, 712)
+        Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.Controls.Add(Me.TabControl1)
+        Me.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
+        Me.Name = "wykresy_exam"
+        Me.ShowIcon = False
+        Me.Text = "Wykresy - egzamin"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TabPage2.ResumeLayout(False)
+        Me.TabPage1.ResumeLayout(False)
+        CType(Me.Chart1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TabControl1.ResumeLayout(False)
+        Me.TableLayoutPanel1.ResumeLayout(False)
+        Me.TableLayoutPanel1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents RESETUJ As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents NR As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents KOLORYToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PokażToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UkryjToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WYBIERZ As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents USTAWA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Chart1 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+End Class
