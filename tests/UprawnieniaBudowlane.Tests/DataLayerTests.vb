@@ -1,13 +1,5 @@
 Public Class DataLayerTests
 
-    ' Points the program's connection string at a fresh copy of the seeded database.
-    Friend Shared Function KopiaBazy() As String
-        Dim plik As String = Path.Combine(Path.GetTempPath(), "ub-" & Guid.NewGuid().ToString("N") & ".sqlite")
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "base.sqlite"), plik)
-        Global.Uprawnienia_Budowlane.My.MySettings.Default("ConnectionString") = "Data Source=" & plik
-        Return plik
-    End Function
-
     <Fact>
     Public Sub Tabele_wczytuja_sie_a_wykresy_zapisuja()
         KopiaBazy()

@@ -1,0 +1,54 @@
+Public Class Form1
+
+    ' Font of the headers, recomputed on Resize by the rule the other windows use.
+    Public font_nag_wyni As Single
+    ' The main panel's size recorded by dost_rozm.
+    Public okno_width As Integer, okno_height As Integer
+    ' Exam settings read from ustawienia: the pass mark and the question counts of building law,
+    ' safety and administrative procedure.
+    Public wymag_popr_odp_exam As Integer, l_pyt_PB As Integer, l_pyt_BHP As Integer, l_pyt_KPA As Integer
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.DzialyTableAdapter.Fill(Me.DataSet1.dzialy)
+        Me.PytaniaTableAdapter.Fill(Me.DataSet1.pytania)
+        Me.Pytania_specTableAdapter.Fill(Me.DataSet1.pytania_spec)
+        Me.UstawyTableAdapter.Fill(Me.DataSet1.ustawy)
+        Me.Ustawy_specTableAdapter.Fill(Me.DataSet1.ustawy_spec)
+        Me.WymaganiaTableAdapter.Fill(Me.DataSet1.wymagania)
+        Me.WykresyTableAdapter.Fill(Me.DataSet1.wykresy)
+        Me.Wykresy_examTableAdapter.Fill(Me.DataSet1.wykresy_exam)
+        Me.UstawieniaTableAdapter.Fill(Me.DataSet1.ustawienia)
+
+        ' Rows 4 to 7 of ustawienia hold the exam settings.
+        wymag_popr_odp_exam = CType(DataSet1.ustawienia.Rows(4)(2), Integer)
+        l_pyt_PB = CType(DataSet1.ustawienia.Rows(5)(2), Integer)
+        l_pyt_BHP = CType(DataSet1.ustawienia.Rows(6)(2), Integer)
+        l_pyt_KPA = CType(DataSet1.ustawienia.Rows(7)(2), Integer)
+    End Sub
+
+    Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+        font_nag_wyni = 0.0065 * Me.Height + 3.3742
+    End Sub
+
+    Private Sub WYNIKIToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WYNIKIToolStripMenuItem.Click
+        Wyniki.Show()
+    End Sub
+
+    Private Sub ODPOWIEDZINAUKAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ODPOWIEDZINAUKAToolStripMenuItem.Click
+        odpowiedzi.Show()
+    End Sub
+
+    Private Sub ODPOWIEDZIEGZAMINToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ODPOWIEDZIEGZAMINToolStripMenuItem.Click
+        odp_exam.Show()
+    End Sub
+
+    Private Sub DOSTOSUJROZMIAROKNAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DOSTOSUJROZMIAROKNAToolStripMenuItem.Click
+        dost_rozm.Show()
+    End Sub
+
+    ' Undoes dost_rozm: the main panel is anchored again and fills the window under the menu.
+    Private Sub PEŁNEOKNOToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PEŁNEOKNOToolStripMenuItem.Click
+        TableLayoutPanel2.Bounds = New Rectangle(0, MenuStrip1.Height, ClientSize.Width, ClientSize.Height - MenuStrip1.Height)
+        TableLayoutPanel2.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right
+    End Sub
+End Class
