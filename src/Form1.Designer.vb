@@ -41,6 +41,8 @@ Partial Class Form1
         Me.WYNIKIToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ODPOWIEDZINAUKAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ODPOWIEDZIEGZAMINToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WYKRESYNAUKAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WYKRESYEGZAMINToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DOSTOSUJROZMIARToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DOSTOSUJROZMIAROKNAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PEŁNEOKNOToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -120,7 +122,7 @@ Partial Class Form1
         'MenuStrip1
         '
         Me.MenuStrip1.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WYNIKIToolStripMenuItem, Me.ODPOWIEDZINAUKAToolStripMenuItem, Me.ODPOWIEDZIEGZAMINToolStripMenuItem, Me.DOSTOSUJROZMIARToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WYNIKIToolStripMenuItem, Me.ODPOWIEDZINAUKAToolStripMenuItem, Me.ODPOWIEDZIEGZAMINToolStripMenuItem, Me.WYKRESYNAUKAToolStripMenuItem, Me.WYKRESYEGZAMINToolStripMenuItem, Me.DOSTOSUJROZMIARToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1008, 24)
@@ -144,6 +146,18 @@ Partial Class Form1
         Me.ODPOWIEDZIEGZAMINToolStripMenuItem.Name = "ODPOWIEDZIEGZAMINToolStripMenuItem"
         Me.ODPOWIEDZIEGZAMINToolStripMenuItem.Size = New System.Drawing.Size(147, 20)
         Me.ODPOWIEDZIEGZAMINToolStripMenuItem.Text = "ODPOWIEDZI - EGZAMIN"
+        '
+        'WYKRESYNAUKAToolStripMenuItem
+        '
+        Me.WYKRESYNAUKAToolStripMenuItem.Name = "WYKRESYNAUKAToolStripMenuItem"
+        Me.WYKRESYNAUKAToolStripMenuItem.Size = New System.Drawing.Size(114, 20)
+        Me.WYKRESYNAUKAToolStripMenuItem.Text = "WYKRESY - NAUKA"
+        '
+        'WYKRESYEGZAMINToolStripMenuItem
+        '
+        Me.WYKRESYEGZAMINToolStripMenuItem.Name = "WYKRESYEGZAMINToolStripMenuItem"
+        Me.WYKRESYEGZAMINToolStripMenuItem.Size = New System.Drawing.Size(129, 20)
+        Me.WYKRESYEGZAMINToolStripMenuItem.Text = "WYKRESY - EGZAMIN"
         '
         'DOSTOSUJROZMIARToolStripMenuItem
         '
@@ -248,6 +262,8 @@ Partial Class Form1
     Friend WithEvents WYNIKIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ODPOWIEDZINAUKAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ODPOWIEDZIEGZAMINToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WYKRESYNAUKAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WYKRESYEGZAMINToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DOSTOSUJROZMIARToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DOSTOSUJROZMIAROKNAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PEŁNEOKNOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

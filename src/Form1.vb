@@ -26,6 +26,14 @@ Public Class Form1
         l_pyt_KPA = CType(DataSet1.ustawienia.Rows(7)(2), Integer)
     End Sub
 
+    ' The chart windows change wykresy and wykresy_exam in memory, so both are saved on closing.
+    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Me.Validate()
+        Me.WykresyBindingSource.EndEdit()
+        Me.WykresyTableAdapter.Update(Me.DataSet1.wykresy)
+        Me.Wykresy_examTableAdapter.Update(Me.DataSet1.wykresy_exam)
+    End Sub
+
     Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         font_nag_wyni = 0.0065 * Me.Height + 3.3742
     End Sub
@@ -40,6 +48,14 @@ Public Class Form1
 
     Private Sub ODPOWIEDZIEGZAMINToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ODPOWIEDZIEGZAMINToolStripMenuItem.Click
         odp_exam.Show()
+    End Sub
+
+    Private Sub WYKRESYNAUKAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WYKRESYNAUKAToolStripMenuItem.Click
+        Wykresy.Show()
+    End Sub
+
+    Private Sub WYKRESYEGZAMINToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WYKRESYEGZAMINToolStripMenuItem.Click
+        wykresy_exam.Show()
     End Sub
 
     Private Sub DOSTOSUJROZMIAROKNAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DOSTOSUJROZMIAROKNAToolStripMenuItem.Click

@@ -301,10 +301,11 @@ Public Class Wykresy
       ' Without this, the grid would add a column for every table field next to the four designer
       ' columns.
       Me.DataGridView1.AutoGenerateColumns = False
-      Me.DataGridView1.DataSource = Form1.WykresyBindingSource
       Me.DataGridView1.Columns("WYBIERZ").DataPropertyName = "WYBRANO"
       Me.DataGridView1.Columns("NR").DataPropertyName = "LP2"
       Me.DataGridView1.Columns("USTAWA").DataPropertyName = "USTAWA"
+      ' Mono binds the columns only when the data source is set, so it comes after their names.
+      Me.DataGridView1.DataSource = Form1.WykresyBindingSource
 
       ' Colouring needs the grid rows, which exist only after the data source is set.
       koloruj_grid()

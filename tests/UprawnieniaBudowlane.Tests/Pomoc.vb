@@ -25,14 +25,14 @@ Friend Module Pomoc
         Return Okna.Form1
     End Function
 
-    ' Answers the next message box (a modal window) with the given result, and records its title.
-    Friend Function Odpowiedz(ByVal wynik As DialogResult) As List(Of String)
+    ' Answers the next message boxes (modal windows) with the given result, and records their titles.
+    Friend Function Odpowiedz(ByVal wynik As DialogResult, Optional ByVal ile As Integer = 1) As List(Of String)
         Dim tytuly As New List(Of String)
         Dim zegar As New Timer() With {.Interval = 50}
         AddHandler zegar.Tick, Sub()
                                    Dim okno = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
                                    If okno IsNot Nothing Then
-                                       zegar.Stop()
+                                       If tytuly.Count + 1 = ile Then zegar.Stop()
                                        tytuly.Add(okno.Text)
                                        okno.DialogResult = wynik
                                    End If
@@ -53,6 +53,41 @@ Friend Module Pomoc
         ds.pytania_spec.Addpytania_specRow(2, 1, "P2", "a", "b", "c", "B", "", "C", 1, 2, 0, "0", 0, 1, 0, 0, 0, "2")
         ds.pytania_spec.Addpytania_specRow(3, 2, "P3", "a", "b", "c", "C", "", "0", 1, 3, 0, "C", 0, 1, 0, 0, 0, "3")
         ds.pytania_spec.Addpytania_specRow(4, 3, "P4", "a", "b", "c", "A", "", "A", 1, 4, 0, "A", 0, 2, 0, 0, 0, "4")
+    End Sub
+
+    ' Stored learning results: row 0, section 1 with acts A and B, section 2 with act C.
+    Friend Sub Wykresy(ByVal okno As Form1)
+        Dim wyniki = {{-1, -1, -1}, {-1, -1, -1}, {800, -1, 500}, {600, -1, -1}, {-1, -1, -1}, {300, -1, 900}}
+        Dim opis = {"|Wszystkie przepisy|0|0|0", "|Dział pierwszy|0|1|0", "1|A|10|1|1", "2|B|30|1|2", "|Dział drugi|0|2|0", "3|C|20|2|1"}
+        For lp As Integer = 0 To 5
+            Dim pola = opis(lp).Split("|"c)
+            Dim wartosci As New List(Of Object) From {CLng(lp), pola(0), pola(1), CLng(pola(2)), CLng(pola(3)), CLng(pola(4)), 1L, 0L, 0L}
+            For j As Integer = 1 To 80
+                wartosci.Add(CLng(If(j <= 3, wyniki(lp, j - 1), -1)))
+            Next
+            okno.DataSet1.wykresy.Rows.Add(wartosci.ToArray())
+        Next
+        okno.WykresyTableAdapter.Update(okno.DataSet1.wykresy)
+    End Sub
+
+    Private Function Zdarzenie(ByVal nazwa As String) As Reflection.MethodInfo
+        Return GetType(DataGridView).GetMethod(nazwa, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+    End Function
+
+    ' Clicks a button cell of a grid.
+    Friend Sub Kliknij(ByVal siatka As DataGridView, ByVal kolumna As Integer, ByVal wiersz As Integer)
+        Zdarzenie("OnCellContentClick").Invoke(siatka, {New DataGridViewCellEventArgs(kolumna, wiersz)})
+    End Sub
+
+    ' Ticks or unticks a check box cell the way the user does: the value changes in the editor,
+    ' then the mouse button comes up.
+    Friend Sub Zaznacz(ByVal siatka As DataGridView, ByVal kolumna As Integer, ByVal wiersz As Integer)
+        siatka.CurrentCell = siatka.Rows(wiersz).Cells(kolumna)
+        siatka.BeginEdit(False)
+        Dim komorka = CType(siatka.CurrentCell, DataGridViewCheckBoxCell)
+        komorka.EditingCellFormattedValue = CStr(komorka.Value) <> "1"
+        siatka.NotifyCurrentCellDirty(True)
+        Zdarzenie("OnCellMouseUp").Invoke(siatka, {New DataGridViewCellMouseEventArgs(kolumna, wiersz, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
     End Sub
 
     ' The question column of a listing: the law headers and the questions under them.
