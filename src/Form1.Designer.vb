@@ -43,6 +43,7 @@ Partial Class Form1
         Me.ODPOWIEDZIEGZAMINToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WYKRESYNAUKAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WYKRESYEGZAMINToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AKTYWACJAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DOSTOSUJROZMIARToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DOSTOSUJROZMIAROKNAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PEŁNEOKNOToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -122,7 +123,7 @@ Partial Class Form1
         'MenuStrip1
         '
         Me.MenuStrip1.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WYNIKIToolStripMenuItem, Me.ODPOWIEDZINAUKAToolStripMenuItem, Me.ODPOWIEDZIEGZAMINToolStripMenuItem, Me.WYKRESYNAUKAToolStripMenuItem, Me.WYKRESYEGZAMINToolStripMenuItem, Me.DOSTOSUJROZMIARToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WYNIKIToolStripMenuItem, Me.ODPOWIEDZINAUKAToolStripMenuItem, Me.ODPOWIEDZIEGZAMINToolStripMenuItem, Me.WYKRESYNAUKAToolStripMenuItem, Me.WYKRESYEGZAMINToolStripMenuItem, Me.DOSTOSUJROZMIARToolStripMenuItem, Me.AKTYWACJAToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1008, 24)
@@ -177,6 +178,12 @@ Partial Class Form1
         Me.PEŁNEOKNOToolStripMenuItem.Name = "PEŁNEOKNOToolStripMenuItem"
         Me.PEŁNEOKNOToolStripMenuItem.Size = New System.Drawing.Size(220, 22)
         Me.PEŁNEOKNOToolStripMenuItem.Text = "PEŁNE OKNO"
+        '
+        'AKTYWACJAToolStripMenuItem
+        '
+        Me.AKTYWACJAToolStripMenuItem.Name = "AKTYWACJAToolStripMenuItem"
+        Me.AKTYWACJAToolStripMenuItem.Size = New System.Drawing.Size(79, 20)
+        Me.AKTYWACJAToolStripMenuItem.Text = "AKTYWACJA"
         '
         'TableLayoutPanel2
         '
@@ -264,6 +271,7 @@ Partial Class Form1
     Friend WithEvents ODPOWIEDZIEGZAMINToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WYKRESYNAUKAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WYKRESYEGZAMINToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AKTYWACJAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DOSTOSUJROZMIARToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DOSTOSUJROZMIAROKNAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PEŁNEOKNOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

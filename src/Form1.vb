@@ -58,6 +58,10 @@ Public Class Form1
         wykresy_exam.Show()
     End Sub
 
+    Private Sub AKTYWACJAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AKTYWACJAToolStripMenuItem.Click
+        Aktywacja.Show()
+    End Sub
+
     Private Sub DOSTOSUJROZMIAROKNAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DOSTOSUJROZMIAROKNAToolStripMenuItem.Click
         dost_rozm.Show()
     End Sub

@@ -54,6 +54,15 @@ Namespace My
                 Return CType(Me("ConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:48765/aktywacja")>  _
+        Public ReadOnly Property AdresAktywacji() As String
+            Get
+                Return CType(Me("AdresAktywacji"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
