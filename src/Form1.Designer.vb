@@ -38,6 +38,7 @@ Partial Class Form1
         Me.PytaniaspecBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.WykresyBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.WYBÓRSPECJALNOŚCIToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WYNIKIToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ODPOWIEDZINAUKAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ODPOWIEDZIEGZAMINToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -123,12 +124,18 @@ Partial Class Form1
         'MenuStrip1
         '
         Me.MenuStrip1.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WYNIKIToolStripMenuItem, Me.ODPOWIEDZINAUKAToolStripMenuItem, Me.ODPOWIEDZIEGZAMINToolStripMenuItem, Me.WYKRESYNAUKAToolStripMenuItem, Me.WYKRESYEGZAMINToolStripMenuItem, Me.DOSTOSUJROZMIARToolStripMenuItem, Me.AKTYWACJAToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WYBÓRSPECJALNOŚCIToolStripMenuItem, Me.WYNIKIToolStripMenuItem, Me.ODPOWIEDZINAUKAToolStripMenuItem, Me.ODPOWIEDZIEGZAMINToolStripMenuItem, Me.WYKRESYNAUKAToolStripMenuItem, Me.WYKRESYEGZAMINToolStripMenuItem, Me.DOSTOSUJROZMIARToolStripMenuItem, Me.AKTYWACJAToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1008, 24)
         Me.MenuStrip1.TabIndex = 0
         Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'WYBÓRSPECJALNOŚCIToolStripMenuItem
+        '
+        Me.WYBÓRSPECJALNOŚCIToolStripMenuItem.Name = "WYBÓRSPECJALNOŚCIToolStripMenuItem"
+        Me.WYBÓRSPECJALNOŚCIToolStripMenuItem.Size = New System.Drawing.Size(132, 20)
+        Me.WYBÓRSPECJALNOŚCIToolStripMenuItem.Text = "WYBÓR SPECJALNOŚCI"
         '
         'WYNIKIToolStripMenuItem
         '
@@ -266,6 +273,7 @@ Partial Class Form1
     Friend WithEvents PytaniaspecBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents WykresyBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents WYBÓRSPECJALNOŚCIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WYNIKIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ODPOWIEDZINAUKAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ODPOWIEDZIEGZAMINToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

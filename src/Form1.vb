@@ -9,6 +9,9 @@ Public Class Form1
     Public wymag_popr_odp_exam As Integer, l_pyt_PB As Integer, l_pyt_BHP As Integer, l_pyt_KPA As Integer
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono raises Load again when the window is recreated (ShowInTaskbar), which must not
+        ' reload the tables over the changes in memory.
+        If DataSet1.ustawienia.Count > 0 Then Return
         Me.DzialyTableAdapter.Fill(Me.DataSet1.dzialy)
         Me.PytaniaTableAdapter.Fill(Me.DataSet1.pytania)
         Me.Pytania_specTableAdapter.Fill(Me.DataSet1.pytania_spec)
@@ -24,6 +27,18 @@ Public Class Form1
         l_pyt_PB = CType(DataSet1.ustawienia.Rows(5)(2), Integer)
         l_pyt_BHP = CType(DataSet1.ustawienia.Rows(6)(2), Integer)
         l_pyt_KPA = CType(DataSet1.ustawienia.Rows(7)(2), Integer)
+
+        ' Label33 and Label34 show the saved choice.
+        Form2_wyb_spec.wczytaj_wyb_spec_i_rodzaj()
+        Form2_wyb_spec.wyswietl_wyb_spec_i_rodzaj()
+    End Sub
+
+    ' Every other window needs a choice, so with none saved (rows 1 and 2 hold 0) the choice
+    ' window opens at the start.
+    Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        If CType(DataSet1.ustawienia.Rows(1)(2), Integer) = 0 Or CType(DataSet1.ustawienia.Rows(2)(2), Integer) = 0 Then
+            Form2_wyb_spec.Show(Me)
+        End If
     End Sub
 
     ' The chart windows change wykresy and wykresy_exam in memory, so both are saved on closing.
@@ -36,6 +51,10 @@ Public Class Form1
 
     Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         font_nag_wyni = 0.0065 * Me.Height + 3.3742
+    End Sub
+
+    Private Sub WYBÓRSPECJALNOŚCIToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WYBÓRSPECJALNOŚCIToolStripMenuItem.Click
+        Form2_wyb_spec.Show()
     End Sub
 
     Private Sub WYNIKIToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WYNIKIToolStripMenuItem.Click

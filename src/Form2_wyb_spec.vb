@@ -2,7 +2,7 @@ Imports Devart.Data.SQLite
 
 Public Class Form2_wyb_spec
 
-    Dim myThread As New System.Threading.Thread(AddressOf Progress.ShowDialog)
+    Dim myThread As New System.Threading.Thread(AddressOf My.Forms.Progress.ShowDialog)
 
     Private Sub Form2_wyb_spec_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -23,7 +23,7 @@ Public Class Form2_wyb_spec
 
         ' A Thread can be started only once, so each click creates a new one. STA is needed for
         ' the dialog it shows.
-        myThread = New System.Threading.Thread(AddressOf Progress.ShowDialog)
+        myThread = New System.Threading.Thread(AddressOf My.Forms.Progress.ShowDialog)
         myThread.SetApartmentState(System.Threading.ApartmentState.STA)
         ' Index 0 in both lists is the "wybierz" placeholder, so 0 means nothing was chosen.
         If ComboBox1.SelectedIndex = 0 And ComboBox2.SelectedIndex = 0 Then
@@ -307,6 +307,28 @@ Public Class Form2_wyb_spec
         update_start()
     End Sub
 
+    ''' <summary>
+    ''' Runs updejt while the progress dialog started on myThread shows, then closes the dialog,
+    ''' brings Form1 back and closes this window.
+    ''' </summary>
+    Private Sub update_start()
+        updejt()
+
+        ' The dialog runs on myThread, so it is closed through its own handle once that exists.
+        Dim postep As Progress = Progress
+        Do While myThread.IsAlive AndAlso Not postep.IsHandleCreated
+            System.Threading.Thread.Sleep(10)
+        Loop
+        If myThread.IsAlive Then postep.Invoke(Sub() postep.Close())
+        myThread.Join()
+        ' A new dialog is made for the next save, since this one belongs to the ended thread.
+        My.Forms.Progress = Nothing
+
+        Form1.Opacity = 1
+        Form1.ShowInTaskbar = True
+        Me.Close()
+    End Sub
+
     Private Sub updejt()
         Try
             ' Both table updates run inside one transaction scope.
@@ -353,7 +375,7 @@ Public Class Form2_wyb_spec
                 rowss3.Delete()
             Next
             For Each rowss2 As DataSet1.ustawy_specRow In Form1.DataSet1.ustawy_spec
-                Form1.DataSet1.wykresy.AddwykresyRow(CType(rowss2(0), Long), CType(rowss2("LP"), String), CType(rowss2("USTAWA"), String), CType(rowss2("L_PYTAN"), Long), CType(rowss2("DZIALY"), Long), CType(rowss2("WYMAGANIA"), Long), 1, 0, 0, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1)
+                Form1.DataSet1.wykresy.AddwykresyRow(CType(rowss2(0), Long), CType(rowss2("LP"), String), CType(rowss2("USTAWA"), String), CType(rowss2("L_PYTAN"), Long), CType(rowss2("DZIALY"), Long), CType(rowss2("WYMAGANIA"), Long), 1, 0, 0, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1, -1)
             Next
 
             Form1.Validate()

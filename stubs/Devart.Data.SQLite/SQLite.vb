@@ -152,7 +152,10 @@ Namespace Devart.Data.SQLite
                 Return Inner.ConnectionString
             End Get
             Set(ByVal value As String)
-                Inner.ConnectionString = value
+                ' Mono.Data.Sqlite would enlist each connection in an ambient TransactionScope,
+                ' where two connections to one file wait on each other's lock; the stand-in
+                ' leaves them out of it, so each command commits on its own.
+                Inner.ConnectionString = value & ";Enlist=N"
             End Set
         End Property
 
