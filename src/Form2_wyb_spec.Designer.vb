@@ -122,6 +122,7 @@ Partial Class Form2_wyb_spec
         Me.Label1.TabIndex = 3
         Me.Label1.Text = "Wybrana specjalność i rodzaj uprawnień budowlanych"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label1.UseCompatibleTextRendering = True
         Me.Label1.Visible = False
         '
         'Label2

@@ -291,12 +291,10 @@ Partial Class Wykresy
         '
         'TabControl1
         '
-        Me.TabControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
-            Or System.Windows.Forms.AnchorStyles.Left) _
-            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.TabControl1.Appearance = System.Windows.Forms.TabAppearance.FlatButtons
         Me.TabControl1.Controls.Add(Me.TabPage1)
         Me.TabControl1.Controls.Add(Me.TabPage2)
+        Me.TabControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabControl1.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.TabControl1.ItemSize = New System.Drawing.Size(1, 1)
         Me.TabControl1.Location = New System.Drawing.Point(-5, 52)
@@ -348,13 +346,14 @@ Partial Class Wykresy
         Me.DataGridView1.RowHeadersVisible = False
         Me.DataGridView1.RowTemplate.DefaultCellStyle.Padding = New System.Windows.Forms.Padding(5)
         Me.DataGridView1.RowTemplate.DefaultCellStyle.SelectionBackColor = System.Drawing.Color.Sienna
+        Me.DataGridView1.RowTemplate.Height = 34
         Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridView1.Size = New System.Drawing.Size(1009, 679)
         Me.DataGridView1.TabIndex = 14
         '
         'WYBIERZ
         '
-        Me.WYBIERZ.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.ColumnHeader
+        Me.WYBIERZ.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
         Me.WYBIERZ.FalseValue = "0"
         Me.WYBIERZ.HeaderText = "WYBIERZ"
         Me.WYBIERZ.Name = "WYBIERZ"
@@ -363,7 +362,7 @@ Partial Class Wykresy
         '
         'NR
         '
-        Me.NR.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.ColumnHeader
+        Me.NR.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
         DataGridViewCellStyle6.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         Me.NR.DefaultCellStyle = DataGridViewCellStyle6
         Me.NR.HeaderText = "NR"
@@ -386,7 +385,7 @@ Partial Class Wykresy
         '
         'RESETUJ
         '
-        Me.RESETUJ.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.ColumnHeader
+        Me.RESETUJ.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
         DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle8.BackColor = System.Drawing.Color.White
         DataGridViewCellStyle8.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
@@ -411,8 +410,8 @@ Partial Class Wykresy
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.WhiteSmoke
         Me.ClientSize = New System.Drawing.Size(1008, 730)
-        Me.Controls.Add(Me.TableLayoutPanel1)
         Me.Controls.Add(Me.TabControl1)
+        Me.Controls.Add(Me.TableLayoutPanel1)
         Me.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.MinimumSize = New System.Drawing.Size(1024, 768)
         Me.Name = "Wykresy"

@@ -143,12 +143,23 @@ Public Class Wykresy
   Private licznik As Integer
 
   Private Sub DataGridView1_CellMouseUp(sender As System.Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseUp
-    ' Committing the checkbox on mouse up raises CellValueChanged at once rather than when the
-    ' cell loses focus. It also writes the new WYBRANO into the bound row before that handler
-    ' reads it.
-    If e.ColumnIndex = 0 And (e.RowIndex <> -1) Then
-      Me.DataGridView1.EndEdit()
+    ' Setting the new WYBRANO on mouse up raises CellValueChanged at once rather than when the
+    ' cell loses focus. It also writes the new value into the bound row before that handler reads
+    ' it. The value is taken from the row, not from the check box, which under Mono knows only
+    ' Boolean values and would always commit TrueValue. Only a click on the box changes it.
+    If e.ColumnIndex = 0 And (e.RowIndex <> -1) AndAlso Me.DataGridView1.Rows(e.RowIndex).Cells(0).ContentBounds.Contains(e.Location) Then
+      Me.DataGridView1.CancelEdit()
+      Me.DataGridView1.Rows(e.RowIndex).Cells(0).Value = 1 - Form1.DataSet1.wykresy.Rows(e.RowIndex).Item("WYBRANO")
       Me.DataGridView1.Refresh()
+    End If
+  End Sub
+
+  Private Sub DataGridView1_CellPainting(sender As System.Object, e As System.Windows.Forms.DataGridViewCellPaintingEventArgs) Handles DataGridView1.CellPainting
+    ' A check box cell that can't format the Long WYBRANO as a Boolean is drawn from its value.
+    If e.ColumnIndex = 0 And (e.RowIndex <> -1) AndAlso Not TypeOf e.FormattedValue Is Boolean Then
+      e.PaintBackground(e.ClipBounds, True)
+      ControlPaint.DrawCheckBox(e.Graphics, e.CellBounds.X + (e.CellBounds.Width - 13) \ 2, e.CellBounds.Y + (e.CellBounds.Height - 13) \ 2, 13, 13, If(e.Value = 1, ButtonState.Checked, ButtonState.Normal))
+      e.Handled = True
     End If
   End Sub
 

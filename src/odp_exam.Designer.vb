@@ -284,6 +284,7 @@ Partial Class odp_exam
         Me.DataGridView2.RowHeadersDefaultCellStyle = DataGridViewCellStyle4
         Me.DataGridView2.RowHeadersVisible = False
         Me.DataGridView2.RowTemplate.DefaultCellStyle.Padding = New System.Windows.Forms.Padding(5)
+        Me.DataGridView2.RowTemplate.Height = 34
         Me.DataGridView2.Size = New System.Drawing.Size(1512, 1042)
         Me.DataGridView2.TabIndex = 0
         '

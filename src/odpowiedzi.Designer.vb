@@ -98,6 +98,7 @@ Partial Class odpowiedzi
         Me.DataGridView2.ReadOnly = True
         Me.DataGridView2.RowHeadersVisible = False
         Me.DataGridView2.RowTemplate.DefaultCellStyle.Padding = New System.Windows.Forms.Padding(5)
+        Me.DataGridView2.RowTemplate.Height = 34
         Me.DataGridView2.Size = New System.Drawing.Size(1008, 677)
         Me.DataGridView2.TabIndex = 0
         '

@@ -1,8 +1,9 @@
 ' Stand-in for the Chart control of System.Windows.Forms.DataVisualization.Charting, which Mono
 ' does not implement. It holds only the types and members that the chart windows use, keeps what
-' is set on them, raises Customize before it paints, and paints plainly: each series' points as
-' columns (a Line series as a line) on the Y axis from Minimum to Maximum, and the texts of the
-' enabled legends with their custom items. No 3D and no styling beyond the colours it is given.
+' is set on them, repaints when a series' points or IsValueShownAsLabel change, raises Customize
+' before it paints, and paints plainly: each series' points as columns (a Line series as a line)
+' on the Y axis from Minimum to Maximum, and the texts of the enabled legends with their custom
+' items. No 3D and no styling beyond the colours it is given.
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 Imports System.Drawing
@@ -45,7 +46,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
         Public ReadOnly Property ChartAreas As New Collection(Of ChartArea)
         Public ReadOnly Property Legends As New Collection(Of Legend)
-        Public ReadOnly Property Series As New Collection(Of Series)
+        Public ReadOnly Property Series As New SeriesCollection(Me)
         Public Property TextAntiAliasingQuality As TextAntiAliasingQuality
 
         Public Event Customize As EventHandler
@@ -159,7 +160,16 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Property ChartType As SeriesChartType
         Public Property Color As Color
         Public Property Font As Font = New Font(FontFamily.GenericSansSerif, 8)
+        Private _isValueShownAsLabel As Boolean
         Public Property IsValueShownAsLabel As Boolean
+            Get
+                Return _isValueShownAsLabel
+            End Get
+            Set(ByVal value As Boolean)
+                _isValueShownAsLabel = value
+                Chart?.Invalidate()
+            End Set
+        End Property
         Public Property IsVisibleInLegend As Boolean = True
         Public Property LabelAngle As Integer
         Public Property LabelBackColor As Color
@@ -170,7 +180,24 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Property YValuesPerPoint As Integer = 1
         Public ReadOnly Property EmptyPointStyle As New DataPointCustomProperties
         Public ReadOnly Property SmartLabelStyle As New SmartLabelStyle
-        Public ReadOnly Property Points As New DataPointCollection
+        Public ReadOnly Property Points As New DataPointCollection(Me)
+        ' The chart that shows this series, so that what it shows repaints it.
+        Friend Chart As Chart
+    End Class
+
+    Public Class SeriesCollection
+        Inherits Collection(Of Series)
+
+        Private ReadOnly chart As Chart
+
+        Friend Sub New(ByVal chart As Chart)
+            Me.chart = chart
+        End Sub
+
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As Series)
+            item.Chart = chart
+            MyBase.InsertItem(index, item)
+        End Sub
     End Class
 
     Public Class DataPointCustomProperties
@@ -188,6 +215,22 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Class DataPointCollection
         Inherits Collection(Of DataPoint)
+
+        Private ReadOnly series As Series
+
+        Friend Sub New(ByVal series As Series)
+            Me.series = series
+        End Sub
+
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As DataPoint)
+            MyBase.InsertItem(index, item)
+            series.Chart?.Invalidate()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            series.Chart?.Invalidate()
+        End Sub
 
         Public Function AddY(ByVal yValue As Object) As Integer
             Add(New DataPoint With {.YValues = {Convert.ToDouble(yValue)}})

@@ -79,15 +79,13 @@ Friend Module Pomoc
         Zdarzenie("OnCellContentClick").Invoke(siatka, {New DataGridViewCellEventArgs(kolumna, wiersz)})
     End Sub
 
-    ' Ticks or unticks a check box cell the way the user does: the value changes in the editor,
-    ' then the mouse button comes up.
+    ' Clicks a check box cell the way the user does: the mouse button goes down and up on the box,
+    ' and the grid decides the new value.
     Friend Sub Zaznacz(ByVal siatka As DataGridView, ByVal kolumna As Integer, ByVal wiersz As Integer)
-        siatka.CurrentCell = siatka.Rows(wiersz).Cells(kolumna)
-        siatka.BeginEdit(False)
-        Dim komorka = CType(siatka.CurrentCell, DataGridViewCheckBoxCell)
-        komorka.EditingCellFormattedValue = CStr(komorka.Value) <> "1"
-        siatka.NotifyCurrentCellDirty(True)
-        Zdarzenie("OnCellMouseUp").Invoke(siatka, {New DataGridViewCellMouseEventArgs(kolumna, wiersz, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
+        Dim komorka As Rectangle = siatka.GetCellDisplayRectangle(kolumna, wiersz, False)
+        Dim mysz As New MouseEventArgs(MouseButtons.Left, 1, komorka.X + komorka.Width \ 2, komorka.Y + komorka.Height \ 2, 0)
+        Zdarzenie("OnMouseDown").Invoke(siatka, {mysz})
+        Zdarzenie("OnMouseUp").Invoke(siatka, {mysz})
     End Sub
 
     ' The question column of a listing: the law headers and the questions under them.
