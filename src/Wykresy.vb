@@ -157,8 +157,10 @@ Public Class Wykresy
   Private Sub DataGridView1_CellPainting(sender As System.Object, e As System.Windows.Forms.DataGridViewCellPaintingEventArgs) Handles DataGridView1.CellPainting
     ' A check box cell that can't format the Long WYBRANO as a Boolean is drawn from its value.
     If e.ColumnIndex = 0 And (e.RowIndex <> -1) AndAlso Not TypeOf e.FormattedValue Is Boolean Then
+      ' The box is drawn where the cell's content bounds put it, the area that CellMouseUp takes.
+      Dim box As Rectangle = Me.DataGridView1.Rows(e.RowIndex).Cells(0).ContentBounds
       e.PaintBackground(e.ClipBounds, True)
-      ControlPaint.DrawCheckBox(e.Graphics, e.CellBounds.X + (e.CellBounds.Width - 13) \ 2, e.CellBounds.Y + (e.CellBounds.Height - 13) \ 2, 13, 13, If(e.Value = 1, ButtonState.Checked, ButtonState.Normal))
+      ControlPaint.DrawCheckBox(e.Graphics, e.CellBounds.X + box.X, e.CellBounds.Y + box.Y, box.Width, box.Height, If(e.Value = 1, ButtonState.Checked, ButtonState.Normal))
       e.Handled = True
     End If
   End Sub
