@@ -62,6 +62,7 @@ Public Class Form2_wyb_spec
             ' Statistics are sent only when no debugger is attached. Any failure is written to the
             ' console and does not stop the save.
             If Not System.Diagnostics.Debugger.IsAttached Then
+                Dim dataStream As System.IO.Stream = Nothing, response As Net.WebResponse = Nothing, reader As System.IO.StreamReader = Nothing
                 Try
                     Dim request1 As System.Net.WebRequest = System.Net.WebRequest.Create("http://stats.example/bdx/stat.php")
 
@@ -88,15 +89,15 @@ Public Class Form2_wyb_spec
                     ' letters in specja and rodzaj take two bytes each.
                     request1.ContentLength = byteArray.Length
 
-                    Dim dataStream As System.IO.Stream = request1.GetRequestStream()
+                    dataStream = request1.GetRequestStream()
                     dataStream.Write(byteArray, 0, byteArray.Length)
                     dataStream.Close()
 
-                    Dim response As Net.WebResponse = request1.GetResponse()
+                    response = request1.GetResponse()
 
                     dataStream = response.GetResponseStream()
 
-                    Dim reader As New System.IO.StreamReader(dataStream)
+                    reader = New System.IO.StreamReader(dataStream)
 
                     Dim responseFromServer As String = reader.ReadToEnd()
 
@@ -112,6 +113,10 @@ Public Class Form2_wyb_spec
 
                 Catch ex As Exception
                     Console.WriteLine("Błąd połączenia:" + ex.ToString)
+                Finally
+                    If reader IsNot Nothing Then reader.Close()
+                    If dataStream IsNot Nothing Then dataStream.Close()
+                    If response IsNot Nothing Then response.Close()
                 End Try
             End If
 
@@ -263,7 +268,7 @@ Public Class Form2_wyb_spec
         ' 1..n, one entry per kept question.
         While LP_PIIB.Count > 0
             Randomize()
-            random_odp = Int((LP_PIIB.Count - 1) * Rnd())
+            random_odp = Int(LP_PIIB.Count * Rnd())
             olista2.Add(LP_PIIB(random_odp))
             LP_PIIB.RemoveAt(random_odp)
             k = k + 1
@@ -340,11 +345,12 @@ Public Class Form2_wyb_spec
                     Form1.Ustawy_specTableAdapter.Update(Form1.DataSet1.ustawy_spec)
                     Form1.PytaniaspecBindingSource.EndEdit()
                     Form1.Pytania_specTableAdapter.Update(Form1.DataSet1.pytania_spec)
+                    sct1.Complete()
 
                 Catch ex As Exception
                     MessageBox.Show("Database Update Failed!" & vbNewLine & ex.Message)
+                    Return
                 End Try
-                sct1.Complete()
             End Using
 
             Dim rowsmm As DataRow

@@ -44,6 +44,14 @@ Public Class WyborTests
         Assert.Equal({"1", "2"}, {ds.ustawienia.Rows(1)("WARTOSC"), ds.ustawienia.Rows(2)("WARTOSC")})
         Assert.Equal({"  architektoniczna", "  projektowe bez ograniczeń"}, {okno.Label33.Text, okno.Label34.Text})
 
+        ' The shuffle can give the last question any place: within a few choices it is not always last.
+        Dim ostatni = Function() CLng(Zapisane().pytania_spec.Rows(8)("SORT"))
+        For proba As Integer = 1 To 5
+            If ostatni() <> 9 Then Exit For
+            Wybierz(okno, 1, 2)
+        Next
+        Assert.NotEqual(9L, ostatni())
+
         ' The next start shows the saved choice and does not open the choice window.
         okno.Close()
         Okna.Form1.Show()
