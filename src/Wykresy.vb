@@ -219,7 +219,7 @@ Public Class Wykresy
             Next
 
             ' Row 0 is part of this count, since it also has WYMAGANIA = 0.
-            If Form1.DataSet1.wykresy.Select("WYBRANO=" & 1 & "and WYMAGANIA=" & 0).Length <= 2 Then
+            If Form1.DataSet1.wykresy.Select("WYBRANO=" & 1 & "and WYMAGANIA=" & 0).Length <= 1 Then
               Form1.DataSet1.wykresy.Rows(0).Item("WYBRANO") = 0
             End If
 
@@ -256,7 +256,7 @@ Public Class Wykresy
           wiersz3(0).Item("WYBRANO") = 0
           Me.DataGridView1.Rows(wiersz3(0).Item(0)).DefaultCellStyle.ForeColor = Color.Gray
           Me.DataGridView1.Rows(wiersz3(0).Item(0)).DefaultCellStyle.BackColor = Color.WhiteSmoke
-          If Form1.DataSet1.wykresy.Select("WYBRANO=" & 1 & "and WYMAGANIA=" & 0).Length <= 2 Then
+          If Form1.DataSet1.wykresy.Select("WYBRANO=" & 1 & "and WYMAGANIA=" & 0).Length <= 1 Then
             Form1.DataSet1.wykresy.Rows(0).Item("WYBRANO") = 0
           End If
         End If
@@ -265,6 +265,7 @@ Public Class Wykresy
   End Sub
 
   Private font_size As Integer
+  Private utworzone_czcionki As New System.Collections.Generic.List(Of System.Drawing.Font)
 
 #Region "resize"
 
@@ -284,6 +285,11 @@ Public Class Wykresy
     Me.Button6.Font = Me.Button3.Font
     Me.Button1.Font = New System.Drawing.Font(Me.Button1.Font.FontFamily, font_size)
     Me.MenuStrip1.Font = Me.Button3.Font
+    ' On .NET a control keeps its old font when the new one is equal, so that one is not disposed.
+    For Each stara As System.Drawing.Font In utworzone_czcionki
+      If stara IsNot Me.DataGridView1.Font AndAlso stara IsNot Me.Button1.Font Then stara.Dispose()
+    Next
+    utworzone_czcionki = New System.Collections.Generic.List(Of System.Drawing.Font)({Me.DataGridView1.Font, Me.Chart1.ChartAreas(0).AxisX.TitleFont, Me.Chart1.ChartAreas(0).AxisY.TitleFont, Me.Chart1.Legends(0).Font, Me.Button1.Font})
   End Sub
 
 #End Region

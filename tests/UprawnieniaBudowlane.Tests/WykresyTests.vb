@@ -36,6 +36,7 @@ Public Class WykresyTests
         Zaznacz(w.DataGridView1, 0, 5)
         w.Button1.PerformClick()
         Assert.Equal(0L, okno.DataSet1.wykresy.Rows(4)("WYBRANO"))
+        Assert.Equal(1L, okno.DataSet1.wykresy.Rows(0)("WYBRANO"))
         Assert.Equal({-1L, -1L, -1L}, Pola(okno, 4))
         Assert.Equal({800L, -1L, 500L}, Pola(okno, 0))
     End Sub
