@@ -5,6 +5,7 @@ Public Class Wyniki
     Private Property xxx As Object
     Private Property yyy As String
     Private Property font_size As Object
+    Private grid_font As System.Drawing.Font
 
 
     Private Sub Wyniki_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -33,7 +34,11 @@ Public Class Wyniki
         font_size = 0.0065 * Me.Height + 3.3742
 
         'resizing the font
-        DataGridView2.Font = New System.Drawing.Font(DataGridView2.Font.FontFamily, font_size)
+        Dim old_font As System.Drawing.Font = grid_font
+        grid_font = New System.Drawing.Font(DataGridView2.Font.FontFamily, font_size)
+        DataGridView2.Font = grid_font
+        ' On .NET a control keeps its old font when the new one is equal, so that one is not disposed.
+        If old_font IsNot Nothing AndAlso old_font IsNot DataGridView2.Font Then old_font.Dispose()
 
     End Sub
 
@@ -100,7 +105,11 @@ Public Class Wyniki
                 xxx = String.Format("{0:0.0}", 0) & "%"
             End If
             ' For example, 30 answered out of 120 questions gives 25.0%.
-            yyy = String.Format("{0:0.0}", wiersz.Item("L_ODPOW") / wiersz.Item("L_PYTAN") * 100) & "%"
+            If (wiersz.Item("L_PYTAN") > 0) Then
+                yyy = String.Format("{0:0.0}", wiersz.Item("L_ODPOW") / wiersz.Item("L_PYTAN") * 100) & "%"
+            Else
+                yyy = String.Format("{0:0.0}", 0) & "%"
+            End If
 
             DataGridView2.Rows.Add(wiersz.Item("LP"), wiersz.Item("USTAWA"), wiersz.Item("L_PYTAN"), wiersz.Item("L_ODPOW"), yyy, wiersz.Item("L_POPRAW"), wiersz.Item("L_ODPOW") - wiersz.Item("L_POPRAW"), xxx)
         Next

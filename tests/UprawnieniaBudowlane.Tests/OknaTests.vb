@@ -16,6 +16,7 @@ Public Class OknaTests
     Public Sub Wyniki_sumuja_dzialy_i_procenty()
         Dim okno As Form1 = Start()
         Dane(okno.DataSet1)
+        okno.DataSet1.ustawy_spec.Addustawy_specRow(6, "22", 2, "Ustawa bez pytań", 1, 5, "4", 1, 0, 0, 0)
         okno.WYNIKIToolStripMenuItem.PerformClick()
         Dim siatka As DataGridView = Okna.Wyniki.DataGridView2
         Dim wiersz = Function(i As Integer) String.Join("|", siatka.Rows(i).Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)))
@@ -24,6 +25,7 @@ Public Class OknaTests
         Assert.Equal("|Dział pierwszy|5|2|" & proc(40) & "|1|1|" & proc(50), wiersz(1))
         Assert.Equal("2|Warunki techniczne|2|0|" & proc(0) & "|0|0|" & proc(0), wiersz(3))
         Assert.Equal("|Dział drugi|4|4|" & proc(100) & "|3|1|" & proc(75), wiersz(4))
+        Assert.Equal("4|Ustawa bez pytań|0|0|" & proc(0) & "|0|0|" & proc(0), wiersz(6))
     End Sub
 
     <Fact>
