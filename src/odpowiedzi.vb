@@ -13,17 +13,30 @@ Public Class odpowiedzi
     Private idx_row As Integer
     Private idxx_row As Integer
     Private font_size
+    Private regular_font As Font
+    Private bold_font As Font
+    Private radio_font As Font
     Private Sub wyniki_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         ' Font size grows linearly with form height. For example, a height of 768 gives 0.0065 ×
         ' 768 + 3.3742 ≈ 8.37 pt.
         font_size = 0.0065 * Me.Height + 3.3742
-        Button1.Font = New Font(Button1.Font.FontFamily, font_size)
-        Button4.Font = New Font(Button4.Font.FontFamily, font_size, FontStyle.Bold)
-        RadioButton1.Font = New Font(RadioButton1.Font.FontFamily, font_size)
+        Dim old_regular As Font = regular_font
+        Dim old_bold As Font = bold_font
+        Dim old_radio As Font = radio_font
+        regular_font = New Font(Button1.Font.FontFamily, font_size)
+        bold_font = New Font(Button4.Font.FontFamily, font_size, FontStyle.Bold)
+        radio_font = New Font(RadioButton1.Font.FontFamily, font_size)
+        Button1.Font = regular_font
+        Button4.Font = bold_font
+        RadioButton1.Font = radio_font
         RadioButton2.Font = RadioButton1.Font
         RadioButton3.Font = RadioButton1.Font
         MenuStrip1.Font = Button4.Font
         DataGridView2.Font = Button1.Font
+        ' On .NET a control keeps its old font when the new one is equal, so that one is not disposed.
+        If old_regular IsNot Nothing AndAlso old_regular IsNot Button1.Font Then old_regular.Dispose()
+        If old_bold IsNot Nothing AndAlso old_bold IsNot Button4.Font Then old_bold.Dispose()
+        If old_radio IsNot Nothing AndAlso old_radio IsNot RadioButton1.Font Then old_radio.Dispose()
     End Sub
     ''' <summary>
     ''' Shows every answered question, grouped under a header row per law. This handler also runs

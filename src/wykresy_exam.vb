@@ -19,6 +19,7 @@ Public Class wykresy_exam
     Private Property licznik As Integer
     Private Property wskaznik As Integer
     Private Property font_size As Integer
+    Private Property utworzone_czcionki As New List(Of Font)
 
     Private Sub Wykresy_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -127,6 +128,11 @@ Public Class wykresy_exam
         Button1.Font = Button5.Font
         Button3.Font = Button5.Font
         MenuStrip1.Font = Button3.Font
+        ' On .NET a control keeps its old font when the new one is equal, so that one is not disposed.
+        For Each stara As Font In utworzone_czcionki
+            If stara IsNot DataGridView1.Font AndAlso stara IsNot Button5.Font Then stara.Dispose()
+        Next
+        utworzone_czcionki = New List(Of Font)({DataGridView1.Font, Chart1.ChartAreas(0).AxisX.TitleFont, Chart1.ChartAreas(0).AxisY.TitleFont, Chart1.Legends(0).Font, Chart1.Legends(1).Font, Button5.Font})
 
     End Sub
 
