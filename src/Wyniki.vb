@@ -2,8 +2,8 @@ Public Class Wyniki
 
     Private Property window_state As Integer
     Private Property last_win_state As Integer
-    Private Property xxx As Object
-    Private Property yyy As String
+    Private Property wynik_proc As Object
+    Private Property postep_proc As String
     Private Property font_size As Object
     Private grid_font As System.Drawing.Font
 
@@ -100,18 +100,18 @@ Public Class Wyniki
 
             ' No answers means 0.0%, not a division by zero.
             If (wiersz.Item("L_ODPOW") > 0) Then
-                xxx = String.Format("{0:0.0}", wiersz.Item("L_POPRAW") / wiersz.Item("L_ODPOW") * 100) & "%"
+                wynik_proc = String.Format("{0:0.0}", wiersz.Item("L_POPRAW") / wiersz.Item("L_ODPOW") * 100) & "%"
             Else
-                xxx = String.Format("{0:0.0}", 0) & "%"
+                wynik_proc = String.Format("{0:0.0}", 0) & "%"
             End If
             ' For example, 30 answered out of 120 questions gives 25.0%.
             If (wiersz.Item("L_PYTAN") > 0) Then
-                yyy = String.Format("{0:0.0}", wiersz.Item("L_ODPOW") / wiersz.Item("L_PYTAN") * 100) & "%"
+                postep_proc = String.Format("{0:0.0}", wiersz.Item("L_ODPOW") / wiersz.Item("L_PYTAN") * 100) & "%"
             Else
-                yyy = String.Format("{0:0.0}", 0) & "%"
+                postep_proc = String.Format("{0:0.0}", 0) & "%"
             End If
 
-            DataGridView2.Rows.Add(wiersz.Item("LP"), wiersz.Item("USTAWA"), wiersz.Item("L_PYTAN"), wiersz.Item("L_ODPOW"), yyy, wiersz.Item("L_POPRAW"), wiersz.Item("L_ODPOW") - wiersz.Item("L_POPRAW"), xxx)
+            DataGridView2.Rows.Add(wiersz.Item("LP"), wiersz.Item("USTAWA"), wiersz.Item("L_PYTAN"), wiersz.Item("L_ODPOW"), postep_proc, wiersz.Item("L_POPRAW"), wiersz.Item("L_ODPOW") - wiersz.Item("L_POPRAW"), wynik_proc)
         Next
 
         DataGridView2.Columns("WYNIK").DefaultCellStyle.BackColor = Color.WhiteSmoke
