@@ -101,10 +101,6 @@ Public Class Form2_wyb_spec
 
                     Dim responseFromServer As String = reader.ReadToEnd()
 
-                    reader.Close()
-                    dataStream.Close()
-                    response.Close()
-
                     ' Any reply without "OK" is only logged.
                     If responseFromServer.Contains("OK") Then
                     Else
